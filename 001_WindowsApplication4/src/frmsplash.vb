@@ -26,6 +26,7 @@ Public Class frmsplash
         ' The designer text leaves the program name blank; both labels are set here at load time.
         lbcopyright.Text = program_name & "V " & reg_version & " - " & "Unregistered" & " " & "Copyright Contoso Tools"
         lbpurchase.Text = "Please purchase a registered copy of " & program_name & ". Visit the Contoso Tools website for details :-"
+        Lab_date.Text = FileDateTime(System.Reflection.Assembly.GetExecutingAssembly().Location).ToShortDateString()
 
     End Sub
 
@@ -51,7 +52,7 @@ Public Class frmsplash
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        progress1()
+        progress()
 
     End Sub
 
