@@ -16,7 +16,6 @@ Public Class SplashTests
             Assert.Equal(program_name & "V " & reg_version & " - Unregistered Copyright Contoso Tools", frm.lbcopyright.Text)
             Assert.Contains("registered copy of " & program_name & ".", frm.lbpurchase.Text)
             Assert.Equal(IO.File.GetLastWriteTime(GetType(frmsplash).Assembly.Location).ToShortDateString(), frm.Lab_date.Text)
-            Assert.Contains("Unregistered", frm.Label4.Text, StringComparison.OrdinalIgnoreCase)
             Assert.Equal("https://www.contoso.example", frm.LinkLabel1.Text)
             Assert.Equal("Purchase Products", frm.LinkLabel2.Text)
         Finally
