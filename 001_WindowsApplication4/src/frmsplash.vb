@@ -20,7 +20,7 @@ Public Class frmsplash
         End Set
     End Property
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmsplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' The designer text leaves the program name blank; both labels are set here at load time.
@@ -80,7 +80,7 @@ Public Class frmsplash
         End Try
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbcopyright.Click
+    Private Sub lbcopyright_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbcopyright.Click
 
     End Sub
 End Class
